@@ -12,14 +12,6 @@ Partial Public Class frmEET
     Inherits System.Windows.Forms.Form
 
 #Region "Nested"
-    Public Property HomeDir As String
-        Get
-            Return _HomeDir
-        End Get
-        Set(value As String)
-            _HomeDir = value
-        End Set
-    End Property
     Public Property EETStatus As Object
         Get
             Return _EETStatus

@@ -34,7 +34,7 @@ Public Class frmNumericKeypad
     ''' Parses the displayed text again on every read and passes it to ToLocalString with the given
     ''' precision and length. Data must hold a number Decimal.Parse accepts at that moment.
     ''' </summary>
-    ReadOnly Property DataFormated(Optional ByVal p_Precision As Integer = 2, Optional p_Length As Integer = 0) As String
+    Default ReadOnly Property DataFormated(ByVal p_Precision As Integer, Optional p_Length As Integer = 0) As String
         Get
             Return ToLocalString(Decimal.Parse(Me.Data), p_Precision, p_Length)
         End Get
