@@ -114,8 +114,8 @@ Partial Public Class frmEET
     End Sub
     ''' <summary>
     ''' Runs CheckTimeOutData on every close, not only at start. If both PelvoVexInstall.exe and
-    ''' Install.XML sit in the application folder, it launches the installer with one comma-joined
-    ''' argument: this executable's full path, "Install.XML" and the original command line. The
+    ''' INSTALL.XML sit in the application folder, it launches the installer with one comma-joined
+    ''' argument: this executable's full path, "INSTALL.XML" and the original command line. The
     ''' installer starts just before this process exits.
     ''' </summary>
     Private Sub frmEET_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -123,17 +123,17 @@ Partial Public Class frmEET
         CheckTimeOutData()
 
         If IO.File.Exists(CESTY.AppPath & "\PelvoVexInstall.exe") Then
-            If IO.File.Exists(CESTY.AppPath & "\Install.XML") Then
+            If IO.File.Exists(CESTY.AppPath & "\INSTALL.XML") Then
                 EventLog.WriteEntry(Application.ProductName, "Start instalace nové verze", EventLogEntryType.Information)
                 Dim currentProc As Process = Process.GetCurrentProcess()
-                StartProcess(CESTY.AppPath, "PelvoVexInstall.exe", currentProc.MainModule.FileName & ",Install.XML," & Command())
+                StartProcess(CESTY.AppPath, "PelvoVexInstall.exe", currentProc.MainModule.FileName & ",INSTALL.XML," & Command())
             End If
         End If
 	End Sub
 
     ''' <summary>
-    ''' A pending install (installer plus Install.XML) ends the process at once; the install itself
-    ''' is started from FormClosing. An installer without Install.XML is deleted, and a failed
+    ''' A pending install (installer plus INSTALL.XML) ends the process at once; the install itself
+    ''' is started from FormClosing. An installer without INSTALL.XML is deleted, and a failed
     ''' delete is ignored.
     ''' </summary>
     Private Sub frmEET_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
@@ -143,7 +143,7 @@ Partial Public Class frmEET
         AddHandler Application.ThreadException, AddressOf GlobalErrorHandling
 
         If IO.File.Exists(CESTY.AppPath & "\PelvoVexInstall.exe") Then
-            If IO.File.Exists(CESTY.AppPath & "\Install.XML") Then
+            If IO.File.Exists(CESTY.AppPath & "\INSTALL.XML") Then
                 Me.Close()
                 End
             End If

@@ -124,9 +124,9 @@ Partial Public Class frmEET
         ' The report is always for the current day, because the data folder is chosen from Now.
         Dim l_Datum As Date = Now()
         Dim l_Data As New clsAppData(g_DataDir, l_Datum)
-        ' Only Shop.txt is checked before continuing; EET.txt is read next without a check of its
+        ' Only Shop.TXT is checked before continuing; EET.TXT is read next without a check of its
         ' own.
-        If Not IO.File.Exists(l_Data.GetPath + "Shop.txt") Then
+        If Not IO.File.Exists(l_Data.GetPath + "Shop.TXT") Then
             MessageBox.Show($"Zpráva pro den {l_Datum:dd.MM.yyyy} neexistuje!", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
@@ -137,10 +137,10 @@ Partial Public Class frmEET
         '
         '   Cteni obsahu nakupu
         '
-        l_DayShop.Fill(l_Data.GetPath + "Shop.txt")
+        l_DayShop.Fill(l_Data.GetPath + "Shop.TXT")
         ' Both files go into the same dataset, so the product, document and submission queries
         ' below all see one day's data.
-        l_DayShop.Fill(l_Data.GetPath + "EET.txt")
+        l_DayShop.Fill(l_Data.GetPath + "EET.TXT")
 
         '
         '  3. Suma zbozi dle kodu

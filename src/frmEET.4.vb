@@ -388,7 +388,7 @@ Start:
 
         Try
             Dim myClientFile As New System.Net.WebClient
-            myClientFile.DownloadFile("http://" + My.Settings.cDownloadUrl + Application.ProductName + "\INSTALL.XML", CESTY.Temp + "Install.xml")
+            myClientFile.DownloadFile("http://" + My.Settings.cDownloadUrl + Application.ProductName + "\INSTALL.XML", CESTY.Temp + "INSTALL.XML")
             Dim myDoc As New XmlDocument
             myDoc.Load(CESTY.Temp & "INSTALL.XML")
             Mv = myDoc.SelectSingleNode("Instalation").Attributes("Version").Value
@@ -406,7 +406,7 @@ Start:
                 Unzip = Nothing
                 System.IO.File.Delete(CESTY.Temp & "__INSTALL.ZIP")
                 If System.IO.Directory.Exists(CESTY.AppPath & "\install\") = False Then System.IO.Directory.CreateDirectory(CESTY.AppPath & "\install\")
-                System.IO.File.Copy(CESTY.Temp & "install\PelvoVexInstall.Exe", CESTY.AppPath & "\PelvoVexInstall.Exe", True)
+                System.IO.File.Copy(CESTY.Temp & "INSTALL\PelvoVexInstall.Exe", CESTY.AppPath & "\PelvoVexInstall.exe", True)
                 My.Computer.FileSystem.CopyDirectory(CESTY.Temp & "INSTALL\", CESTY.AppPath & "\install\", True)
                 System.IO.File.Copy(CESTY.Temp & "INSTALL.XML", CESTY.AppPath & "\INSTALL.XML", True)
                 MessageBox.Show("Je k dispozici nová verze programu!" & Environment.NewLine & "Po ukončení programu bude nainstalována", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
