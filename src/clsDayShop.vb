@@ -121,10 +121,10 @@ Public Class clsDayShop
             Dim lcDataPolozka As String() = lcItems(iPol).Split(CChar("|"))
             lcRowPohyb.Id_tblPohyby = Me.g_Dts.tblPohyby.Rows.Count + 1
             lcRowPohyb.Kod = lcDataPolozka(1)
-            ' With an empty price field, the first value is the price and the quantity is 1:
-            ' "120|A1||21|X" gives Mnozstvi 1, Cena 120, while "2|A1|60|21|X" gives Mnozstvi 2,
-            ' Cena 60.
-            If lcDataPolozka(2) = "" Then
+            ' With an empty or zero price field (a button that asks for the amount), the first value
+            ' is the price and the quantity is 1: "120|A1||21|X" gives Mnozstvi 1, Cena 120, while
+            ' "2|A1|60|21|X" gives Mnozstvi 2, Cena 60.
+            If lcDataPolozka(2).ToDecimal = 0 Then
                 lcRowPohyb.Mnozstvi = 1
                 lcRowPohyb.Cena = lcDataPolozka(0).ToDecimal
             Else
