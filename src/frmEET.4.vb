@@ -181,7 +181,7 @@ Partial Public Class frmEET
 
             txtUctenka.Text += vbCrLf + "Datum a čas tržby :" + g_DataIn(8) + vbCrLf
             txtUctenka.Text += "Režim evidence    :" + IIf(g_DataIn(23) = "0", "Běžný", "Zjednodušený") + vbCrLf
-            txtUctenka.Text += "Bezpečnotní kód   :" + l_Result.BKP.Substring(0, 18) + vbCrLf + l_Result.BKP.Substring(19) + vbCrLf
+            txtUctenka.Text += "Bezpečnotní kód   :" + l_Result.BKP.Substring(0, 18) + vbCrLf + l_Result.BKP.Substring(18) + vbCrLf
 
             If l_Result.Vysl = 0 Then
                 EETResultOk(p_Retry, l_Result.FIK, l_Result.BKP, l_Result.PKP, l_Result.EETin, l_Result.EETout, l_Result.UUID)
@@ -324,7 +324,7 @@ Partial Public Class frmEET
 
             txtUctenka.Text += vbCrLf + "Datum a čas tržby :" + g_DataIn(8) + vbCrLf
             txtUctenka.Text += "Režim evidence    :" + IIf(g_DataIn(23) = "0", "Běžný", "Zjednodušený") + vbCrLf
-            txtUctenka.Text += "Bezpečnotní kód   :" + l_EET_SL.BKP.Substring(0, 18) + vbCrLf + l_EET_SL.BKP.Substring(19) + vbCrLf
+            txtUctenka.Text += "Bezpečnotní kód   :" + l_EET_SL.BKP.Substring(0, 18) + vbCrLf + l_EET_SL.BKP.Substring(18) + vbCrLf
 
             If l_Success Then
                 EETResultOk(p_Retry, l_EET_SL.OdpovedPotvrzeni.fik, l_EET_SL.BKP, l_EET_SL.PKP, l_EET_SL.Hlavicka.dat_odesl, l_EET_SL.OdpovedHlavicka.dat_prij, l_EET_SL.Hlavicka.uuid_zpravy)
