@@ -25,7 +25,7 @@ Public Class PrntParagon
     Protected Overrides Sub OnPrintPage(e As System.Drawing.Printing.PrintPageEventArgs)
         Dim l_f As New Font("courier new", 8)
 
-        Using l_g As Drawing.Graphics = e.Graphics
+        Dim l_g As Drawing.Graphics = e.Graphics
             ' Unless VerticalPrint is set, the drawing is rotated by -90 degrees around point
             ' 200,200 in page units.
             If Not My.Settings.VerticalPrint Then
@@ -40,7 +40,6 @@ Public Class PrntParagon
             For l_i As Integer = 0 To g_Paragon.Length - 1
                 l_g.DrawString(g_Paragon(l_i), l_f, Brushes.Black, New Point(0, l_i * 15))
             Next
-        End Using
         MyBase.OnPrintPage(e)
     End Sub
 End Class

@@ -33,7 +33,7 @@ Public Class PrntUctenka
     Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
         Dim l_f As New Font("courier new", 8)
 
-        Using l_g As Drawing.Graphics = e.Graphics
+        Dim l_g As Drawing.Graphics = e.Graphics
             If Not My.Settings.VerticalPrint Then
                 Dim l_m As System.Drawing.Drawing2D.Matrix = l_g.Transform
                 l_m.RotateAt(-90, New Point(200, 200), Drawing.Drawing2D.MatrixOrder.Append)
@@ -55,7 +55,6 @@ Public Class PrntUctenka
                 If l_al <> "" Then l_sf.Alignment = CType([Enum].Parse(GetType(StringAlignment), l_al), StringAlignment)
                 l_g.DrawString(l_txt, l_f, Brushes.Black, getsize(l_xmi), l_sf)
             Next
-        End Using
         MyBase.OnPrintPage(e)
     End Sub
 

@@ -1,0 +1,26 @@
+Public Class SmallSaleTests
+
+    <Fact>
+    Public Sub SaleIsSentStoredAndPrintedWithItsFik()
+        Dim l_Dir As String = Env.NewDir()
+        Dim l_Fik As String = ""
+        Dim l_Since As Date = Now
+        Ui.Run(Sub()
+                   Env.SetTill()
+                   Using l_Till As frmEET = Till.Open(l_Dir),
+                         l_Dialogs As New Dialogs(p_Answer:=Function(t)
+                                                                If t.StartsWith("Tisk") Then l_Fik = l_Till.txtFIK.Text
+                                                                Return DialogResult.None
+                                                            End Function)
+                       l_Till.txtS_Dani1.Numeric_setFormatedValue(121)
+                       l_Till.btnOdeslat.PerformClick()
+                   End Using
+               End Sub)
+        Assert.Matches("^[0-9a-f-]{36}-[0-9a-f]{2}$", l_Fik)
+        Dim l_Line As String() = Till.DayFile(l_Dir, "EET.TXT").Single.Split("|"c)
+        Assert.Equal(l_Fik, l_Line(27))
+        Assert.Equal("121.00", l_Line(9))
+        Assert.Contains("ÚČTENKA EET", Env.Printed(l_Since, l_Fik))
+    End Sub
+
+End Class
