@@ -359,7 +359,7 @@ Partial Public Class frmEET
 Start:
         Dim oStart As New ProcessStartInfo
         Dim l_Rslt As DialogResult
-        oStart.FileName = p_Application
+        oStart.FileName = IO.Path.Combine(p_Destination, p_Application)
         oStart.WorkingDirectory = p_Destination
         If p_Params.Trim <> "" Then
             oStart.Arguments = p_Params
