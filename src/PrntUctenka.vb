@@ -34,6 +34,9 @@ Public Class PrntUctenka
         Dim l_f As New Font("courier new", 8)
 
         Dim l_g As Drawing.Graphics = e.Graphics
+        ' Mono places text on a printer's page in points although its Display unit there is a
+        ' hundredth of an inch, so the layout is drawn in points, which both agree on.
+        l_g.PageUnit = GraphicsUnit.Point
             If Not My.Settings.VerticalPrint Then
                 Dim l_m As System.Drawing.Drawing2D.Matrix = l_g.Transform
                 l_m.RotateAt(-90, New Point(200, 200), Drawing.Drawing2D.MatrixOrder.Append)
@@ -67,9 +70,12 @@ Public Class PrntUctenka
         Dim l_w As Double = Val(p_item.GetAttribute("Width"))
         Dim l_h As Double = Val(p_item.GetAttribute("Height"))
 
-        ' Layout units are scaled so that 210 of them span the printable width, in hundredths of
-        ' an inch; e.g. a width of 315 gives a factor of 1.5, so Left 10 prints at 15.
-        Dim l_s As Single = PrinterSettings.DefaultPageSettings.PrintableArea.Width / 210
+        ' Layout units are scaled so that 210 of them span the printable width (given in hundredths
+        ' of an inch, drawn in points); e.g. a width of 875 is 630 points, a factor of 3, so Left 10
+        ' prints at 30. Mono reports no printable area; the paper's width stands in for it there.
+        Dim l_pw As Single = PrinterSettings.DefaultPageSettings.PrintableArea.Width
+        If l_pw = 0 Then l_pw = PrinterSettings.DefaultPageSettings.PaperSize.Width
+        Dim l_s As Single = l_pw * 72 / 100 / 210
         Dim l_r As RectangleF
         l_r = New RectangleF(l_f * l_s, l_t * l_s, l_w * l_s, l_h * l_s)
 

@@ -87,7 +87,8 @@ Partial Public Class frmEET
             ' The deadline shown comes from the first line only: its sale time plus 48 hours, so a
             ' sale at 14:30 gives 14:30 two days later.
             If MessageBox.Show("Existují nepotvrzené EET účtenky nutné odeslat do " + Date.Parse(g_DataIn(EET_DATA_IN.dat_trzby)).AddHours(48).ToString("dd.MM.yyyy HH:mm:ss") + vbCrLf + "Chcete je nyní odeslat ?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                For Each l_TimeOut As String In g_TimeOutData
+                ' RewriteTimeOutData shifts the lines of g_TimeOutData in place, so the loop runs over a copy.
+                For Each l_TimeOut As String In g_TimeOutData.ToArray
                     g_DataIn = l_TimeOut.Split("|")
                     Me.SendDataToMFCR(EET_Retry.OpakovaneZaslani)
                 Next

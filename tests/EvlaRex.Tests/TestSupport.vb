@@ -206,7 +206,8 @@ Friend Module Env
         For l_Try As Integer = 1 To 100
             If Directory.Exists(PdfDir) Then
                 For Each l_File As String In Directory.GetFiles(PdfDir, "*.pdf").Where(Function(f) File.GetLastWriteTime(f) >= p_Since.AddSeconds(-1))
-                    Dim l_Text As String = Shell("pdftotext", "-layout """ & l_File & """ -")
+                    ' The PDF's font joins ff, fi and fl into ligatures; they are read back as letters.
+                    Dim l_Text As String = Shell("pdftotext", "-layout """ & l_File & """ -").Replace("ﬀ", "ff").Replace("ﬁ", "fi").Replace("ﬂ", "fl").Replace("ﬃ", "ffi").Replace("ﬄ", "ffl")
                     If l_Text.Contains(p_Text) Then Return l_Text
                 Next
             End If
