@@ -140,6 +140,7 @@ Friend Module Env
     Public ReadOnly Program As String = Path.Combine(Root, "src", "bin", "Debug", "net48")
     Public ReadOnly PdfDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
     Private g_Services As New Dictionary(Of Integer, String)
+    Private g_Keep As New List(Of Process)
 
     Public ReadOnly Property Settings As Global.EvlaRex.My.MySettings
         Get
@@ -174,17 +175,18 @@ Friend Module Env
 
     ''' <summary>
     ''' The address of a running EET service stand-in that answers after p_Delay seconds; one
-    ''' process per delay, ended with the test run.
+    ''' process per delay. A shell keeps it until the test run's end closes its input.
     ''' </summary>
     Public Function Service(Optional ByVal p_Delay As Integer = 0) As String
         If Not g_Services.ContainsKey(p_Delay) Then
             Dim l_Port As Integer = FreePort()
-            Dim l_Info As New ProcessStartInfo("mono", String.Format("""{0}"" 127.0.0.1 {1}{2}", Path.Combine(Root, "stubs", "EETService", "bin", "Debug", "net48", "EETService.exe"), l_Port, If(p_Delay > 0, " --delay " & p_Delay, "")))
+            Dim l_Info As New ProcessStartInfo("sh", String.Format("-c ""mono '{0}' 127.0.0.1 {1}{2} & read l; kill $!""", Path.Combine(Root, "stubs", "EETService", "bin", "Debug", "net48", "EETService.exe"), l_Port, If(p_Delay > 0, " --delay " & p_Delay, "")))
             l_Info.UseShellExecute = False
             l_Info.RedirectStandardOutput = True
+            l_Info.RedirectStandardInput = True
             Dim l_Process As Process = Process.Start(l_Info)
             l_Process.StandardOutput.ReadLine()
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() l_Process.Kill()
+            g_Keep.Add(l_Process)
             g_Services(p_Delay) = "http://127.0.0.1:" & l_Port & "/eet/services/EETServiceSOAP/v3"
         End If
         Return g_Services(p_Delay)
