@@ -655,6 +655,8 @@ Partial Public Class dtsEET
             Me.columnId_tblSkupiny = New Global.System.Data.DataColumn("Id_tblSkupiny", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnId_tblSkupiny)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId_tblSkupiny}, false))
+            Me.columnZkratka.DefaultValue = CType("",String)
+            Me.columnPopis.DefaultValue = CType("",String)
             Me.columnId_tblSkupiny.Unique = true
         End Sub
         

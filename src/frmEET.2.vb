@@ -234,6 +234,8 @@ Partial Public Class frmEET
                 Using f As New frmParams
                     f.Fill(g_UserButon)
                     f.ShowDialog()
+                    ' The dialog may rewrite UserButton.XML, so it is read again, as in itmParams_Click.
+                    g_UserButon.Load(IO.Path.Combine(Application.StartupPath, "UserButton.XML"))
                     If CheckParams() = ERR_Status.Err Then
                         MessageBox.Show("Nejsou nastaveny potřebné parametry, nelze pokračovat!", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Me.Close()

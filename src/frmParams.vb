@@ -183,10 +183,11 @@ Public Class frmParams
 
 
         ' "VYBER" is a named store that is emptied and refilled on every click, so the picker only
-        ' offers the current set of suitable certificates.
+        ' offers the current set of suitable certificates. Under Mono Certificates is the store's
+        ' own list, which RemoveRange changes while it goes through it, so a copy is passed.
         Dim store As X509Store = New X509Store("VYBER")
         store.Open(OpenFlags.ReadWrite)
-        store.RemoveRange(store.Certificates)
+        store.RemoveRange(New X509Certificate2Collection(store.Certificates))
 
         Dim newCerts As X509Certificate2Collection = New X509Certificate2Collection
         For Each oCert As X509Certificate2 In v_Store.Certificates
