@@ -107,9 +107,11 @@ Public Class clsDayShop
         lcRowDoklad.CisloDokladu = lcDoklad(2)
         lcRowDoklad.Castka = lcDoklad(0).ToDecimal
         lcRowDoklad.CastkaKartou = lcDoklad(1).ToDecimal
-        ' The same header field is stored as the document number and parsed as the date; if the
-        ' parse fails, Fill throws and stops at this line, because nothing here catches the error.
-        lcRowDoklad.Datum = CDate(lcDoklad(2))
+        ' The same header field is stored as the document number and parsed as the date: a receipt
+        ' number (yyyy-MM-dd-N) gives its date part, since a parser reads "-N" as a time-zone offset
+        ' and fails from N = 15; a deposit line holds a date and time. If the parse fails, Fill
+        ' throws and stops at this line, because nothing here catches the error.
+        lcRowDoklad.Datum = CDate(If(lcDoklad(2) Like "####-##-##-*", lcDoklad(2).Substring(0, 10), lcDoklad(2)))
         lcRowDoklad.Datum = lcRowDoklad.Datum.Date
         Me.g_Dts.tblDoklady.Rows.Add(lcRowDoklad)
 

@@ -206,7 +206,8 @@ Friend Module Env
         For l_Try As Integer = 1 To 100
             If Directory.Exists(PdfDir) Then
                 For Each l_File As String In Directory.GetFiles(PdfDir, "*.pdf").Where(Function(f) File.GetLastWriteTime(f) >= p_Since.AddSeconds(-1))
-                    Dim l_Text As String = Shell("pdftotext", "-layout """ & l_File & """ -")
+                    ' The printer's font joins "ff" (as in a FIK), "fi" and "fl" into ligature characters.
+                    Dim l_Text As String = Shell("pdftotext", "-layout """ & l_File & """ -").Replace(ChrW(&HFB00), "ff").Replace(ChrW(&HFB01), "fi").Replace(ChrW(&HFB02), "fl")
                     If l_Text.Contains(p_Text) Then Return l_Text
                 Next
             End If
