@@ -189,9 +189,14 @@ Partial Public Class frmEET
         ' file.
         g_IniFile = Command()
         If g_IniFile = "/Setup" Then
-            Dim ip As New frmEET_Params
-            ip.ShowDialog()
+            ' The program ends with the dialog: the rest of Load would take "/Setup" for a batch
+            ' file. The dialog is disposed here; left to the finalizer, Mono's Form.Dispose
+            ' crashes the process.
+            Using ip As New frmEET_Params
+                ip.ShowDialog()
+            End Using
             Me.Close()
+            Exit Sub
         End If
         g_GUI = g_IniFile.Trim = ""
 
