@@ -107,9 +107,10 @@ Public Class clsDayShop
         lcRowDoklad.CisloDokladu = lcDoklad(2)
         lcRowDoklad.Castka = lcDoklad(0).ToDecimal
         lcRowDoklad.CastkaKartou = lcDoklad(1).ToDecimal
-        ' The same header field is stored as the document number and parsed as the date; if the
-        ' parse fails, Fill throws and stops at this line, because nothing here catches the error.
-        lcRowDoklad.Datum = CDate(lcDoklad(2))
+        ' The same header field is stored as the document number, and its first ten characters
+        ' give the date: a receipt number starts with yyyy-MM-dd ("2017-03-05-15"), a drawer line
+        ' with the short date. Nothing here catches an error, so a bad date stops Fill.
+        lcRowDoklad.Datum = CDate(lcDoklad(2).Substring(0, 10))
         lcRowDoklad.Datum = lcRowDoklad.Datum.Date
         Me.g_Dts.tblDoklady.Rows.Add(lcRowDoklad)
 
