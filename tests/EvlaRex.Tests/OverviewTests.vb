@@ -186,33 +186,17 @@ Public Class OverviewTests
     End Function
 
     ''' <summary>
-    ''' Receipt number and status icon of each row of the overview's grid.
+    ''' Receipt number and status icon of each row of the overview's grid: the icon is told by its
+    ''' place in the form's list of status images (0 unknown, 1 error, 2 ok).
     ''' </summary>
     Private Shared Function Records(ByVal p_View As frmPrehled) As String()
+        Dim l_Icons As List(Of Bitmap) = Priv.GetF(p_View, "g_ImageStatus")
         Dim l_Records As New List(Of String)
         For Each l_Row As DataGridViewRow In p_View.grdPodani.Rows
-            Dim l_Status As String = "none"
-            If Same(Global.EvlaRex.My.Resources.pngOk, l_Row.Cells("colStatus").Value) Then l_Status = "ok"
-            If Same(Global.EvlaRex.My.Resources.pngError, l_Row.Cells("colStatus").Value) Then l_Status = "error"
-            If Same(Global.EvlaRex.My.Resources.pngUnknow, l_Row.Cells("colStatus").Value) Then l_Status = "timeout"
-            l_Records.Add(l_Row.Cells("PoradcisDataGridViewTextBoxColumn").Value & " " & l_Status)
+            Dim l_Index As Integer = l_Icons.IndexOf(TryCast(l_Row.Cells("colStatus").Value, Bitmap))
+            l_Records.Add(l_Row.Cells("PoradcisDataGridViewTextBoxColumn").Value & " " & If(l_Index < 0, "none", {"timeout", "error", "ok"}(l_Index)))
         Next
         Return l_Records.ToArray
-    End Function
-
-    ''' <summary>
-    ''' Whether the cell shows the icon; painting premultiplies the image's half-transparent
-    ''' pixels, so the opaque ones are compared.
-    ''' </summary>
-    Private Shared Function Same(ByVal p_Icon As Bitmap, ByVal p_Image As Object) As Boolean
-        Dim l_Image As Bitmap = TryCast(p_Image, Bitmap)
-        If l_Image Is Nothing OrElse l_Image.Size <> p_Icon.Size Then Return False
-        For l_X As Integer = 0 To p_Icon.Width - 1
-            For l_Y As Integer = 0 To p_Icon.Height - 1
-                If p_Icon.GetPixel(l_X, l_Y).A = 255 AndAlso l_Image.GetPixel(l_X, l_Y) <> p_Icon.GetPixel(l_X, l_Y) Then Return False
-            Next
-        Next
-        Return True
     End Function
 
     ''' <summary>
