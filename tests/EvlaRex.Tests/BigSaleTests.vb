@@ -63,6 +63,8 @@ Public Class BigSaleTests
         Assert.Equal("121|0|" & l_Eet(7) & "~2|000101|45.50|S_Dani1|Knedlík houskový~30|EET003|0|S_Dani2|1. snížená sazba", Till.DayFile(l_Dir, "Shop.TXT").Single)
         Assert.Matches("(?s)2 \* 45.50\s+1\)Knedlík houskový +91.00\s+2\)1. snížená sazba +30.00\s+Celková tržba +: +121.00.*Fiskální kód\s+" &
                        l_Eet(27) & "\s+Hotovost +: +200.00\s+Vráceno +: +79.00", Env.Printed(l_Since, l_Eet(27)))
+        ' The BKP is printed on two lines, split after its second dash, with no character lost.
+        Assert.Matches("Bezpečnotní kód +: *" & l_Eet(26).Substring(0, 18) & "\s+" & l_Eet(26).Substring(18) & "\s", Env.Printed(l_Since, l_Eet(27)))
         Assert.Equal(121D, Env.Settings.Hotovost)
     End Sub
 
