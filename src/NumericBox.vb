@@ -236,6 +236,8 @@ Public Class NumericBox
                 End If
             End If
             MyBase.Text = l_v.ToString("N", g_NumberFormat)
+            ' Mono keeps the old selection length when Text is set; .NET clears it.
+            SelectionLength = 0
             Return True
         Catch ex As OverflowException
         Catch ex As FormatException

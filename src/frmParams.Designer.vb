@@ -185,6 +185,7 @@ Partial Class frmParams
         Me.TableLayoutPanel1.Controls.Add(Me.txtUctenkaFooter, 1, 9)
         Me.TableLayoutPanel1.Controls.Add(Me.Label16, 0, 9)
         Me.TableLayoutPanel1.Controls.Add(Me.nudResend, 1, 10)
+        Me.TableLayoutPanel1.AutoScroll = True
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(3, 3)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
@@ -264,7 +265,7 @@ Partial Class frmParams
         Me.nudTimeout.Name = "nudTimeout"
         Me.nudTimeout.Size = New System.Drawing.Size(64, 27)
         Me.nudTimeout.TabIndex = 7
-        Me.nudTimeout.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nudTimeout.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.ToolTip1.SetToolTip(Me.nudTimeout, "Zadejte maximální dobu pro čekání na odpověď od MFCR. " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "(Pro testovací prostředí je povolený" & _
         " interval od 0.1 to 9.9 vteřiny, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "pro provozní prostředí od 2.0 to 9.9 vteřiny)")
         Me.nudTimeout.Value = New Decimal(New Integer() {2, 0, 0, 0})
@@ -511,7 +512,7 @@ Partial Class frmParams
         Me.nudResend.Name = "nudResend"
         Me.nudResend.Size = New System.Drawing.Size(64, 27)
         Me.nudResend.TabIndex = 21
-        Me.nudResend.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nudResend.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.ToolTip1.SetToolTip(Me.nudResend, "Interval v minutách v jakém se program bude pokouštet" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "o opakované zaslání nep" & _
         "otvrzených nebo neodeslaných účtenek" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "(Povolený interval je od 1 " & _
         "do 120 minut)")

@@ -132,8 +132,9 @@ Public Class frmParams
         My.Settings.VerticalPrint = rbtVertical.Checked
         My.Settings.BigInterface = chkBigInterface.Checked
 
-        My.Settings.UctenkaHeader = txtUctenkaHeader.Text
-        My.Settings.UctenkaFooter = txtUctenkaFooter.Text
+        ' Lines joined with CR LF: under Mono a typed line break is LF alone.
+        My.Settings.UctenkaHeader = String.Join(vbCrLf, txtUctenkaHeader.Lines)
+        My.Settings.UctenkaFooter = String.Join(vbCrLf, txtUctenkaFooter.Lines)
         My.Settings.Save()
 
         ' Uloz hodnoty

@@ -171,6 +171,33 @@ Public Class ParamsTests
     End Sub
 
     <Fact>
+    Public Sub HeaderAndFooterOfSeveralLinesReachTheParagonOneLineEach()
+        Dim l_Dir As String = Env.NewDir()
+        Dim l_Since As Date = Now
+        Dim l_Keys As Func(Of Form, Boolean) = BigTill.Keys(New List(Of String), "1")
+        Dim l_Handle As Func(Of Form, Boolean) = Function(f)
+                                                     Dim l_Form As frmParams = TryCast(f, frmParams)
+                                                     If l_Form Is Nothing Then Return l_Keys(f)
+                                                     ' Under Mono a line break typed into these boxes is LF alone.
+                                                     l_Form.txtUctenkaHeader.Text = "Obchod U Lipy" & vbLf & "Testovaci 1"
+                                                     l_Form.txtUctenkaFooter.Text = "Dekujeme" & vbLf & "Na shledanou"
+                                                     l_Form.btnSave.PerformClick()
+                                                     Return True
+                                                 End Function
+        Ui.Run(Sub()
+                   Using l_Till As frmEET = BigTill.Open(l_Dir), l_Dialogs As New Dialogs(l_Handle)
+                       l_Till.itmParams.PerformClick()
+                       BigTill.Press(l_Till, "000101")
+                       l_Till.btnKartou.PerformClick()
+                       l_Till.btnOdeslatBig.PerformClick()
+                   End Using
+               End Sub)
+        Dim l_Paragon As String = Env.Printed(l_Since, Till.DayFile(l_Dir, "EET.TXT").Single.Split("|"c)(27))
+        Assert.Matches("(?m)^ {10,}Obchod U Lipy *\n {10,}Testovaci 1 *\nDIČ poplatníka", l_Paragon)
+        Assert.Matches("(?m)^ {10,}Dekujeme *\n {10,}Na shledanou *$", l_Paragon)
+    End Sub
+
+    <Fact>
     Public Sub SaveStaysOffWhileAnIdThePrinterOrTheCertificateIsMissing()
         Dim l_Enabled As New List(Of Boolean)
         Ui.Run(Sub()

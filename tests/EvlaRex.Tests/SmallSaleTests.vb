@@ -12,7 +12,12 @@ Public Class SmallSaleTests
                                                                 If t.StartsWith("Tisk") Then l_Fik = l_Till.txtFIK.Text
                                                                 Return DialogResult.None
                                                             End Function)
-                       l_Till.txtS_Dani1.Numeric_setFormatedValue(121)
+                       ' Typed as a user does: a click selects the amount, then 1, 2, 1.
+                       l_Till.txtS_Dani1.Focus()
+                       Priv.CallM(l_Till.txtS_Dani1, "OnClick", EventArgs.Empty)
+                       For Each l_Key As Char In "121"
+                           Priv.CallM(l_Till.txtS_Dani1, "OnKeyPress", New KeyPressEventArgs(l_Key))
+                       Next
                        l_Till.btnOdeslat.PerformClick()
                    End Using
                End Sub)
