@@ -52,7 +52,7 @@ Partial Class frmEET_Params
         Me.nudTimeout.Name = "nudTimeout"
         Me.nudTimeout.Size = New System.Drawing.Size(64, 27)
         Me.nudTimeout.TabIndex = 1
-        Me.nudTimeout.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nudTimeout.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.nudTimeout.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'lblPlayGround
