@@ -227,8 +227,8 @@ Public Class NumericBox
             Else
                 ' One decimal too many, as after typing into a full fractional part, cuts the last
                 ' character: inserting 5 after the separator of "0.00" gives "0.500", parsed as
-                ' 0.50.
-                If p_TXT.Length - p_TXT.IndexOf(g_NumberFormat.NumberDecimalSeparator) - 1 > DecimalDigits Then
+                ' 0.50. A text without the separator has no decimals to cut: "1250" stays 1250.
+                If p_TXT.Contains(g_NumberFormat.NumberDecimalSeparator) AndAlso p_TXT.Length - p_TXT.IndexOf(g_NumberFormat.NumberDecimalSeparator) - 1 > DecimalDigits Then
                     l_v = Decimal.Parse(p_TXT.Substring(0, p_TXT.Length - 1))
                 Else
                     l_v = 0

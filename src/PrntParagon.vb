@@ -40,6 +40,7 @@ Public Class PrntParagon
             For l_i As Integer = 0 To g_Paragon.Length - 1
                 l_g.DrawString(g_Paragon(l_i), l_f, Brushes.Black, New Point(0, l_i * 15))
             Next
+        l_f.Dispose()
         MyBase.OnPrintPage(e)
     End Sub
 End Class

@@ -58,6 +58,7 @@ Public Class PrntUctenka
                 If l_al <> "" Then l_sf.Alignment = CType([Enum].Parse(GetType(StringAlignment), l_al), StringAlignment)
                 l_g.DrawString(l_txt, l_f, Brushes.Black, getsize(l_xmi), l_sf)
             Next
+        l_f.Dispose()
         MyBase.OnPrintPage(e)
     End Sub
 

@@ -390,6 +390,7 @@ Partial Public Class frmEET
         Dim ip As New frmParams
         ip.Fill(g_UserButon)
         ip.ShowDialog()
+        ip.Dispose()
         g_UserButon = New XmlDocument
         g_UserButon.Load(IO.Path.Combine(Application.StartupPath, "UserButton.XML"))
         SetRezim()

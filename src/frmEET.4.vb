@@ -127,6 +127,7 @@ Partial Public Class frmEET
         Dim l_PKP As String
 
         Dim l_Buffer() As Byte
+        Dim l_Heslo As String
         Dim l_BKP As String
         Dim l_date As DateTime
         Dim l_varTestEET As String
@@ -147,9 +148,11 @@ Partial Public Class frmEET
                 l_Result.CertSb = l_Parse(0)
             Else
                 g_Certifikat = CertGet(g_DataIn(0))
-                l_Buffer = g_Certifikat.Export(X509ContentType.Pfx, "<certificate-export-password>")
+                ' The key leaves the store only for this sale, under a password of its own.
+                l_Heslo = Guid.NewGuid.ToString
+                l_Buffer = g_Certifikat.Export(X509ContentType.Pfx, l_Heslo)
                 System.IO.File.WriteAllBytes(g_DataDir + "eetjadu", l_Buffer)
-                l_Result.CertHeslo = "<certificate-export-password>"
+                l_Result.CertHeslo = l_Heslo
                 l_Result.CertSb = g_DataDir + "eetjadu"
             End If
             l_Result.DIC = g_DataIn(3)
@@ -178,6 +181,7 @@ Partial Public Class frmEET
             l_PKP = l_Result.Trzba(g_DataIn(24), g_DataIn(1) <> "0", g_DataIn(7), l_Date_tb.ToString("yyyy-MM-ddTHH:mm:ssK"), l_BKP, g_DataIn(9).ToDecimal(), g_DataIn(10).ToDecimal(), g_DataIn(11).ToDecimal(),
                                    g_DataIn(12).ToDecimal(), g_DataIn(13).ToDecimal(), g_DataIn(14).ToDecimal(), g_DataIn(15).ToDecimal(), g_DataIn(16).ToDecimal(),
                                    g_DataIn(18).ToDecimal(), g_DataIn(19).ToDecimal(), g_DataIn(20).ToDecimal(), g_DataIn(17).ToDecimal(), g_DataIn(21).ToDecimal(), g_DataIn(22).ToDecimal())
+            If l_Parse.Length = 1 Then System.IO.File.Delete(g_DataDir + "eetjadu")
 
             txtUctenka.Text += vbCrLf + "Datum a čas tržby :" + g_DataIn(8) + vbCrLf
             txtUctenka.Text += "Režim evidence    :" + IIf(g_DataIn(23) = "0", "Běžný", "Zjednodušený") + vbCrLf
@@ -396,10 +400,11 @@ Start:
             Av = Application.ProductVersion
             Av_arr = Av.Split(".")
 
-            If Val(Av_arr(0)) < Val(Mv_arr(0)) OrElse
-                Val(Av_arr(1)) < Val(Mv_arr(1)) OrElse
-                Val(Av_arr(2)) < Val(Mv_arr(2)) OrElse
-                Val(Av_arr(3)) < Val(Mv_arr(3)) Then
+            ' A later part counts only where the earlier ones are equal.
+            If Val(Av_arr(0)) < Val(Mv_arr(0)) OrElse Val(Av_arr(0)) = Val(Mv_arr(0)) AndAlso
+                (Val(Av_arr(1)) < Val(Mv_arr(1)) OrElse Val(Av_arr(1)) = Val(Mv_arr(1)) AndAlso
+                (Val(Av_arr(2)) < Val(Mv_arr(2)) OrElse Val(Av_arr(2)) = Val(Mv_arr(2)) AndAlso
+                Val(Av_arr(3)) < Val(Mv_arr(3)))) Then
                 myClientFile.DownloadFile("http://" + My.Settings.cDownloadUrl + Application.ProductName + "\__INSTALL.ZIP", CESTY.Temp + "\__INSTALL.ZIP")
                 Dim Unzip As New ICSharpCode.SharpZipLib.Zip.FastZip
                 Unzip.ExtractZip(CESTY.Temp & "__INSTALL.ZIP", CESTY.Temp & "INSTALL", "")

@@ -191,14 +191,21 @@ Partial Public Class frmEET
 
     ''' <summary>
     ''' Handlers are detached before Clear, then the tooltips registered for the removed buttons are
-    ''' dropped.
+    ''' dropped, and the buttons and their fonts are disposed.
     ''' </summary>
     Private Sub RemoveButton()
+        Dim l_Removed(grpButtons.Controls.Count - 1) As Control
+        grpButtons.Controls.CopyTo(l_Removed, 0)
         For Each l_Button As Control In grpButtons.Controls
             RemoveHandler l_Button.MouseUp, AddressOf btnQuick_MouseUp
         Next
         grpButtons.Controls.Clear()
         Me.ToolTips.RemoveAll()
+        For Each l_Button As Control In l_Removed
+            Using l_Font As Font = l_Button.Font
+                l_Button.Dispose()
+            End Using
+        Next
     End Sub
 
     ''' <summary>

@@ -63,6 +63,8 @@ Public Class frmItem
             pnlKarta.Enabled = False
             btnTlacitko.Visible = False
         End If
+        ' The texts above were set before the mode, so the save button is judged again for it.
+        txt_TextChanged(Nothing, EventArgs.Empty)
     End Sub
     Private Sub cmbBarva_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbBarva.SelectedIndexChanged
         ' Items come from KnownColor names, so FromName resolves every choice to a real colour for
@@ -97,7 +99,8 @@ Public Class frmItem
             g_Karta("Popis") = txtPopis.Text
             g_Karta("Value") = txtValue.Text
             g_Karta("Color") = cmbBarva.SelectedItem
-            g_Karta("Area") = g_EETAreas(cmbArea.SelectedIndex)
+            ' A stored Area that is not in the list (none, for example) stays until one is chosen.
+            If cmbArea.SelectedIndex >= 0 Then g_Karta("Area") = g_EETAreas(cmbArea.SelectedIndex)
         Else
             g_Skupina("Zkratka") = txtSkupinaNazev.Text
             g_Skupina("Popis") = txtSkupinaPopis.Text

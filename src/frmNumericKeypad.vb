@@ -32,11 +32,11 @@ Public Class frmNumericKeypad
 
     ''' <summary>
     ''' Parses the displayed text again on every read and passes it to ToLocalString with the given
-    ''' precision and length. Data must hold a number Decimal.Parse accepts at that moment.
+    ''' precision and length. The keypad's dot is read as the decimal separator in any culture.
     ''' </summary>
     Default ReadOnly Property DataFormated(ByVal p_Precision As Integer, Optional p_Length As Integer = 0) As String
         Get
-            Return ToLocalString(Decimal.Parse(Me.Data), p_Precision, p_Length)
+            Return ToLocalString(Me.Data.ToDecimal, p_Precision, p_Length)
         End Get
     End Property
 

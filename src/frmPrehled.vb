@@ -201,6 +201,7 @@ Public Class frmPrehled
         Me.Visible = False
 
         l_Reports.ShowDialog()
+        l_Reports.Dispose()
         Me.Visible = True
     End Sub
 

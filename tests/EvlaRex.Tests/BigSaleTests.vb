@@ -96,11 +96,35 @@ Public Class BigSaleTests
     End Sub
 
     <Fact>
+    Public Sub KeypadAmountWithItsDotIsReadUnderACommaCulture()
+        Dim l_Dir As String = Env.NewDir()
+        Dim l_Line As String = ""
+        Ui.Run(Sub()
+                   ' 7.5 typed on the keypad at 15 % by card, on a till set to Czech
+                   Dim l_Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs-CZ")
+                   Try
+                       Using l_Till As frmEET = BigTill.Open(l_Dir), l_Dialogs As New Dialogs(BigTill.Keys(New List(Of String), "7.5"))
+                           BigTill.Press(l_Till, "EET003")
+                           l_Line = l_Till.txtUctenka.Lines.Last(Function(l) l <> "")
+                           l_Till.btnKartou.PerformClick()
+                           l_Till.btnOdeslatBig.PerformClick()
+                       End Using
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = l_Culture
+                   End Try
+               End Sub)
+        Assert.Matches("^2\)1\. snížená sazba +7,50", l_Line)
+        Assert.Equal("7.50", Till.DayFile(l_Dir, "EET.TXT").Single.Split("|"c)(9))
+    End Sub
+
+    <Fact>
     Public Sub ArrowsPageThroughTheSectionsThatHaveActiveButtons()
         Dim l_Sections As String = "<Section Id=""000001"" Name=""Stare"" Text=""Staré""><Button Id=""000102"" Color=""Red"" Status="""" Area=""S_Dani1"" Value=""10"" Text=""Staré"" /></Section>" &
             "<Section Id=""000002"" Name=""Jidlo"" Text=""Jídlo""><Button Id=""000103"" Color=""Yellow"" Status=""Active"" Area=""S_Dani2"" Value=""120"" Text=""Guláš"" /></Section>" &
             "<Section Id=""000003"" Name=""Napoje"" Text=""Nápoje""><Button Id=""000104"" Color=""Cyan"" Status=""Active"" Area=""S_Dani1"" Value=""25"" Text=""Kofola"" /></Section>"
         Dim l_Pages As New List(Of String)
+        Dim l_Removed As Control = Nothing
         Dim l_Flags As Object() = {Env.Settings("p_Zakl_nepodl_dph"), Env.Settings("p_Cest_Sluz")}
         Env.Settings("p_Zakl_nepodl_dph") = False
         Env.Settings("p_Cest_Sluz") = True
@@ -109,6 +133,7 @@ Public Class BigSaleTests
                        Using l_Till As frmEET = BigTill.Open(Env.NewDir(), l_Sections)
                            Dim l_Page As Action = Sub() l_Pages.Add(String.Join("|", l_Till.btnPrev.Text, l_Till.grpButtons.Text, String.Join(" ", l_Till.grpButtons.Controls.Cast(Of Control).Select(Function(c) c.Name.Substring(10))), l_Till.btnNext.Text))
                            l_Page()
+                           l_Removed = l_Till.grpButtons.Controls(0)
                            For Each l_Arrow As Button In {l_Till.btnNext, l_Till.btnNext, l_Till.btnNext, l_Till.btnPrev}
                                l_Arrow.PerformClick()
                                l_Page()
@@ -121,6 +146,8 @@ Public Class BigSaleTests
         End Try
         Assert.Matches("^Napoje\|Standardní\|(EET00[2-4] )*EET005 000101\|Jidlo$", l_Pages(0))
         Assert.Equal({"Standard|Jídlo|000103|Napoje", "Jidlo|Nápoje|000104|Standard", l_Pages(0), "Jidlo|Nápoje|000104|Standard"}, l_Pages.Skip(1))
+        ' A page's buttons are released when the next page replaces them.
+        Assert.True(l_Removed.IsDisposed)
     End Sub
 
     <Fact>

@@ -112,11 +112,14 @@ Public Class ParamsTests
         Dim l_Standard As String() = Nothing, l_Napoje As String() = Nothing
         Dim l_Title As String = ""
         Dim l_Saved As New XmlDocument
-        ' frmItem answers: a new group, a new item, then the edit of that item.
+        ' frmItem answers: the edit of a button without an area, a new group, a new item, then the
+        ' edit of that item.
         Dim l_Item As Func(Of Form, Boolean) = Function(f)
                                                    Dim l_Form As frmItem = TryCast(f, frmItem)
                                                    If l_Form Is Nothing Then Return False
-                                                   If Not l_Form.pnlKarta.Enabled Then
+                                                   If l_Form.txtNazev.Text = "Sleva" Then
+                                                       l_Form.txtPopis.Text = "Sleva 10 %"
+                                                   ElseIf Not l_Form.pnlKarta.Enabled Then
                                                        l_Form.txtSkupinaNazev.Text = "Jidlo"
                                                        l_Form.txtSkupinaPopis.Text = "Jídlo"
                                                    ElseIf l_Form.txtNazev.Text = "" Then
@@ -133,6 +136,7 @@ Public Class ParamsTests
                                                End Function
         WithButtons({"<Section Id=""000000"" Name=""Standard"" Text=""Standardní"">",
                      "<Button Id=""000101"" Color=""Orange"" Status=""Active"" Area=""S_Dani1"" Value=""20.00"" Text=""Rohlík"">Rohlík</Button>",
+                     "<Button Id=""000103"" Color=""Yellow"" Status=""Active"" Area="""" Value="""" Text=""Sleva"">Sleva</Button>",
                      "</Section>",
                      "<Section Id=""000001"" Name=""Napoje"" Text=""Teplé nápoje"">",
                      "<Button Id=""000102"" Color=""Gainsboro"" Status=""Active"" Area=""S_Dani2"" Value=""30.00"" Text=""Čaj"">Čaj</Button>",
@@ -144,6 +148,8 @@ Public Class ParamsTests
                                        l_Form.Fill(p_Doc)
                                        l_Form.Show()
                                        l_Form.TabControl1.SelectedTab = l_Form.TabPage3
+                                       SelectRow(l_Form.grdKarty, "Sleva")
+                                       MenuClick(l_Form.grdKarty, l_Form.itmOprav)
                                        MenuClick(l_Form.grdKarty, l_Form.itmPridej)
                                        SelectRow(l_Form.grdKarty, "Kafe")
                                        MenuClick(l_Form.grdKarty, l_Form.itmOprav)
@@ -164,6 +170,7 @@ Public Class ParamsTests
                     End Sub)
         Assert.Equal("", l_Saved.SelectSingleNode("//Button[@Text='Rohlík']/@Status").Value)
         Assert.Equal("000001|39.00|S_Dani1|Káva presso", String.Join("|", From a In {"../@Id", "@Value", "@Area", "."} Select l_Saved.SelectSingleNode("//Button[@Text='Káva']/" & a).InnerText))
+        Assert.Equal("|Sleva 10 %", l_Saved.SelectSingleNode("//Button[@Text='Sleva']/@Area").Value & "|" & l_Saved.SelectSingleNode("//Button[@Text='Sleva']").InnerText)
         Assert.Equal("000002", l_Saved.SelectSingleNode("//Section[@Name='Jidlo' and @Text='Jídlo']/@Id").Value)
         Assert.DoesNotContain("Rohlík", l_Standard)
         Assert.Equal("Teplé nápoje", l_Title)
@@ -187,6 +194,8 @@ Public Class ParamsTests
         Ui.Run(Sub()
                    Using l_Till As frmEET = BigTill.Open(l_Dir), l_Dialogs As New Dialogs(l_Handle)
                        l_Till.itmParams.PerformClick()
+                       ' Save reloads the settings from the config file, which has no stand-in address.
+                       Env.Settings("EET_EET_Service_EETService") = Env.Service()
                        BigTill.Press(l_Till, "000101")
                        l_Till.btnKartou.PerformClick()
                        l_Till.btnOdeslatBig.PerformClick()
