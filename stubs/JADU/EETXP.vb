@@ -1,5 +1,5 @@
 ' A stand-in for JADU.EETXP, the Windows XP library through which the program sends sales on
-' that system (frmEET.4.vb, SendDataToMFCR, when the OS major version is 5). It has only the
+' that system (frmEET.Send.vb, SendDataToMFCR, when the OS major version is 5). It has only the
 ' members the program uses and no transport: every sale is answered as the library answers when
 ' the EET service cannot be reached (Vysl -2), with PKP and BKP computed from the sale and the
 ' certificate in the PFX file CertSb (password CertHeslo), so the receipt can still be printed.
