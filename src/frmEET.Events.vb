@@ -499,12 +499,12 @@ Partial Public Class frmEET
             ' GUI mode builds the record from the form fields. Field 7 is overwritten with the
             ' receipt serial number, and the record is always a first sending.
             g_DataIn = FormDataToString.Split("|"c)
-            g_DataIn(7) = txtPorad_cis.Text  'Pořadové Číslo účtenky
+            g_DataIn(EET_DATA_IN.porad_cis) = txtPorad_cis.Text  'Pořadové Číslo účtenky
             SendDataToMFCR(EET_Retry.PrvniZaslani)
         Else
             ' In batch mode, field 1 of the input file decides: "1" means a first sending, and
             ' anything else means a repeated one.
-            SendDataToMFCR(IIf(g_DataIn(1) = "1", EET_Retry.PrvniZaslani, EET_Retry.OpakovaneZaslani))
+            SendDataToMFCR(IIf(g_DataIn(EET_DATA_IN.prvnizaslani) = "1", EET_Retry.PrvniZaslani, EET_Retry.OpakovaneZaslani))
         End If
         ClearValues()
         Application.DoEvents()
@@ -523,7 +523,7 @@ Partial Public Class frmEET
     Private Sub btnOdeslatBig_Click(sender As System.Object, e As System.EventArgs) Handles btnOdeslatBig.Click
         Dim Zaokrouhleni As Decimal
         g_DataIn = FormDataToString.Split("|"c)
-        g_DataIn(7) = txtPorad_cis.Text  'Pořadové Číslo účtenky
+        g_DataIn(EET_DATA_IN.porad_cis) = txtPorad_cis.Text  'Pořadové Číslo účtenky
         If Uhrada.Cash <> 0 Then
             If Uhrada.Customer - Uhrada.Cash <> 0 Then
 

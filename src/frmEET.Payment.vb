@@ -1,4 +1,3 @@
-Imports MF.EET
 Imports System.Data.SqlClient
 Imports Jadu
 Imports System.Security.Cryptography.X509Certificates
@@ -480,7 +479,7 @@ Partial Public Class frmEET
                 '
                 '   Ziskani posledniho cisla eet
                 '
-                If lArr(5) = My.Settings.ID_Provozovny And lArr(6) = My.Settings.ID_Pokladny And lArr(1) = 1 Then
+                If lArr(EET_DATA_IN.id_provoz) = My.Settings.ID_Provozovny And lArr(EET_DATA_IN.id_pokl) = My.Settings.ID_Pokladny And lArr(EET_DATA_IN.prvnizaslani) = 1 Then
                     g_LastNumber += 1
                 End If
             Next

@@ -16,9 +16,9 @@ Partial Public Class frmEET
         l_TimeOutData = p_Data(0).ToString
         For l_Ind = 1 To p_Data.Length - 1
             If p_TimeOut Then
-                p_Data(1) = "0"
+                p_Data(EET_DATA_IN.prvnizaslani) = "0"
             Else
-                p_Data(1) = "2"
+                p_Data(EET_DATA_IN.prvnizaslani) = "2"
             End If
             l_TimeOutData &= "|" & p_Data(l_Ind).ToString
         Next
@@ -32,19 +32,19 @@ Partial Public Class frmEET
     Private Sub OutDPH(ByVal p_Retry As Boolean)
 
         If My.Settings.BigInterface AndAlso Not p_Retry Then
-            txtUctenka.Text &= "Celková tržba     :" & g_DataIn(9).PadLeft(21) & vbNewLine
-            If CDbl(g_DataIn(12)) <> 0 Or CDbl(g_DataIn(14)) <> 0 Or CDbl(g_DataIn(16)) <> 0 Then
+            txtUctenka.Text &= "Celková tržba     :" & g_DataIn(EET_DATA_IN.celk_trzba).PadLeft(21) & vbNewLine
+            If CDbl(g_DataIn(EET_DATA_IN.dan1)) <> 0 Or CDbl(g_DataIn(EET_DATA_IN.dan2)) <> 0 Or CDbl(g_DataIn(EET_DATA_IN.dan3)) <> 0 Then
                 txtUctenka.Text &= modExtensions.PadCenter("Rekapitulace DPH", 40) & vbNewLine
-                If CDbl(g_DataIn(12)) <> 0 Then
-                    txtUctenka.Text &= "1)" & My.Settings.Sazba1.ToString & "% " & g_DataIn(11).PadLeft(18) & g_DataIn(12).PadLeft(16) & vbNewLine
+                If CDbl(g_DataIn(EET_DATA_IN.dan1)) <> 0 Then
+                    txtUctenka.Text &= "1)" & My.Settings.Sazba1.ToString & "% " & g_DataIn(EET_DATA_IN.zakl_dan1).PadLeft(18) & g_DataIn(EET_DATA_IN.dan1).PadLeft(16) & vbNewLine
 
                 End If
-                If CDbl(g_DataIn(14)) <> 0 Then
-                    txtUctenka.Text &= "2)" & My.Settings.Sazba2.ToString & "% " & g_DataIn(13).PadLeft(18) & g_DataIn(14).PadLeft(16) & vbNewLine
+                If CDbl(g_DataIn(EET_DATA_IN.dan2)) <> 0 Then
+                    txtUctenka.Text &= "2)" & My.Settings.Sazba2.ToString & "% " & g_DataIn(EET_DATA_IN.zakl_dan2).PadLeft(18) & g_DataIn(EET_DATA_IN.dan2).PadLeft(16) & vbNewLine
 
                 End If
-                If CDbl(g_DataIn(16)) <> 0 Then
-                    txtUctenka.Text &= "3)" & My.Settings.Sazba3.ToString & "% " & g_DataIn(15).PadLeft(18) & g_DataIn(16).PadLeft(16) & vbNewLine
+                If CDbl(g_DataIn(EET_DATA_IN.dan3)) <> 0 Then
+                    txtUctenka.Text &= "3)" & My.Settings.Sazba3.ToString & "% " & g_DataIn(EET_DATA_IN.zakl_dan3).PadLeft(18) & g_DataIn(EET_DATA_IN.dan3).PadLeft(16) & vbNewLine
 
                 End If
             End If
@@ -61,17 +61,17 @@ Partial Public Class frmEET
 
         l_ErrMessage = p_ErrMessage.Replace(vbNewLine, "~")
 
-        g_DataOut(1) = p_BKP
-        g_DataOut(2) = ""
-        g_DataOut(3) = IIf(p_Err = -1000, "TimeOut", IIf(p_Err = -1001, "Connection", "Error"))
-        g_DataOut(0) = p_PKP
-        g_DataOut(4) = p_ErrMessage
-        g_DataOut(5) = CStr(p_Odeslano)
-        g_DataOut(6) = CStr(p_Odmitnuto)
+        g_DataOut(EET_DATA_OUT.bkp) = p_BKP
+        g_DataOut(EET_DATA_OUT.fik) = ""
+        g_DataOut(EET_DATA_OUT.status) = IIf(p_Err = -1000, "TimeOut", IIf(p_Err = -1001, "Connection", "Error"))
+        g_DataOut(EET_DATA_OUT.pkp) = p_PKP
+        g_DataOut(EET_DATA_OUT.message) = p_ErrMessage
+        g_DataOut(EET_DATA_OUT.dat_odeslani) = CStr(p_Odeslano)
+        g_DataOut(EET_DATA_OUT.dat_prijeti) = CStr(p_Odmitnuto)
 
         If g_GUI Then
-            If g_DataIn(2) = "0" Then
-                SaveData(CDate(g_DataIn(8)), g_DataOut, False)
+            If g_DataIn(EET_DATA_IN.overeni) = "0" Then
+                SaveData(CDate(g_DataIn(EET_DATA_IN.dat_trzby)), g_DataOut, False)
             End If
 
             If p_Err = -1000 Or p_Err = -1001 Then
@@ -111,7 +111,7 @@ Partial Public Class frmEET
                 txtUctenka.Text &= vbNewLine & modExtensions.PadCenter("MFCR účtenku odmítlo !", 40) & vbNewLine & vbNewLine
                 MessageBox.Show("Chyba zpracování!" & vbNewLine & vbNewLine & l_ErrMessage, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 If p_Retry = EET_Retry.OpakovaneZaslani Then
-                    RewriteTimeOutData(g_DataIn(24))
+                    RewriteTimeOutData(g_DataIn(EET_DATA_IN.uid))
                 End If
             End If
         Else
@@ -139,15 +139,15 @@ Partial Public Class frmEET
         Dim l_Parametry As Dictionary(Of String, String)
 
 
-        g_DataOut(1) = p_BKP
-        g_DataOut(2) = p_Fik
-        g_DataOut(3) = ""
-        g_DataOut(0) = p_PKP
-        g_DataOut(4) = ""
-        g_DataOut(5) = CStr(p_Odeslano)
-        g_DataOut(6) = CStr(p_Prijato)
-        If g_DataIn(2) = "0" Then
-            SaveData(CDate(g_DataIn(8)), g_DataOut, False)
+        g_DataOut(EET_DATA_OUT.bkp) = p_BKP
+        g_DataOut(EET_DATA_OUT.fik) = p_Fik
+        g_DataOut(EET_DATA_OUT.status) = ""
+        g_DataOut(EET_DATA_OUT.pkp) = p_PKP
+        g_DataOut(EET_DATA_OUT.message) = ""
+        g_DataOut(EET_DATA_OUT.dat_odeslani) = CStr(p_Odeslano)
+        g_DataOut(EET_DATA_OUT.dat_prijeti) = CStr(p_Prijato)
+        If g_DataIn(EET_DATA_IN.overeni) = "0" Then
+            SaveData(CDate(g_DataIn(EET_DATA_IN.dat_trzby)), g_DataOut, False)
         End If
         txtFIK.Text = p_Fik
         Application.DoEvents()
@@ -178,7 +178,7 @@ Partial Public Class frmEET
                     l_Print.Print()
                 Loop Until MessageBox.Show("Tisk účtenky je vpořádku ?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes
             Else
-                RewriteTimeOutData(g_DataIn(24))
+                RewriteTimeOutData(g_DataIn(EET_DATA_IN.uid))
             End If
         Else
             l_Cesta = (IIf(HomeDir Is Nothing, Application.StartupPath, HomeDir) & "\" & IO.Path.GetFileNameWithoutExtension(g_IniFile) & ".EEO")
@@ -220,7 +220,7 @@ Partial Public Class frmEET
             If NumberOfShoping = 0 Then
                 Return
             End If
-            l_Line = Uhrada.Cash.ToString & "|" & Uhrada.Card.ToString & "|" & IIf(p_VkladVyber, Now.ToString, g_DataIn(7))
+            l_Line = Uhrada.Cash.ToString & "|" & Uhrada.Card.ToString & "|" & IIf(p_VkladVyber, Now.ToString, g_DataIn(EET_DATA_IN.porad_cis))
             For l_Ind = 0 To g_Shoping.Length - 1
                 l_Line &= "~" & g_Shoping(l_Ind).ToDottedDecimal
             Next

@@ -13,7 +13,6 @@ Partial Public Class frmEET
     Private Sub UctenkaHeader(Optional ByVal p_Date As Boolean = False)
         Dim l_Uctenka() As String
         Dim l_Bod As String
-        Dim l_DIC As String
         Dim l_Data = My.Settings.UctenkaHeader
         l_Uctenka = l_Data.Split(vbCrLf)
         txtUctenka.Text = ""
@@ -106,18 +105,18 @@ Partial Public Class frmEET
     Private Function LoadReportParameters() As Dictionary(Of String, String)
         Dim l_Parameters As Dictionary(Of String, String)
         l_Parameters = New Dictionary(Of String, String)
-        l_Parameters.Add("txtDIC", g_DataIn(3))
-        l_Parameters.Add("txtPor_Cislo", g_DataIn(7))
-        l_Parameters.Add("txtID_Provozovny", g_DataIn(5))
-        l_Parameters.Add("txtID_Pokladny", g_DataIn(6))
-        l_Parameters.Add("txtDatum", g_DataIn(8))
-        l_Parameters.Add("txtTrzba", g_DataIn(9))
-        If g_DataIn(23) = "0" Then
+        l_Parameters.Add("txtDIC", g_DataIn(EET_DATA_IN.dic_popl))
+        l_Parameters.Add("txtPor_Cislo", g_DataIn(EET_DATA_IN.porad_cis))
+        l_Parameters.Add("txtID_Provozovny", g_DataIn(EET_DATA_IN.id_provoz))
+        l_Parameters.Add("txtID_Pokladny", g_DataIn(EET_DATA_IN.id_pokl))
+        l_Parameters.Add("txtDatum", g_DataIn(EET_DATA_IN.dat_trzby))
+        l_Parameters.Add("txtTrzba", g_DataIn(EET_DATA_IN.celk_trzba))
+        If g_DataIn(EET_DATA_IN.rezim) = "0" Then
             l_Parameters.Add("txtRezim", "Běžný")
         Else
             l_Parameters.Add("txtRezim", "Zjednodušený")
         End If
-        l_Parameters.Add("txtBKP", g_DataOut(1))
+        l_Parameters.Add("txtBKP", g_DataOut(EET_DATA_OUT.bkp))
 
         Return l_Parameters
     End Function
@@ -141,13 +140,13 @@ Partial Public Class frmEET
 
         ' pokud se jedna o DUS aplikaci -> neni dotnet 4 /windows Xp starsi/
         If Environment.OSVersion.Version.Major = 5 Then
-            l_Parse = g_DataIn(0).Split("|")
+            l_Parse = g_DataIn(EET_DATA_IN.id_cert).Split("|")
             l_Result = New JADU.EETXP
             If l_Parse.Length > 1 Then
                 l_Result.CertHeslo = l_Parse(1)
                 l_Result.CertSb = l_Parse(0)
             Else
-                g_Certifikat = CertGet(g_DataIn(0))
+                g_Certifikat = CertGet(g_DataIn(EET_DATA_IN.id_cert))
                 ' The key leaves the store only for this sale, under a password of its own.
                 l_Heslo = Guid.NewGuid.ToString
                 l_Buffer = g_Certifikat.Export(X509ContentType.Pfx, l_Heslo)
@@ -155,36 +154,36 @@ Partial Public Class frmEET
                 l_Result.CertHeslo = l_Heslo
                 l_Result.CertSb = g_DataDir + "eetjadu"
             End If
-            l_Result.DIC = g_DataIn(3)
-            l_Result.DICZast = g_DataIn(4)
-            l_Result.IDProvoz = g_DataIn(5)
-            l_Result.IDPokl = g_DataIn(6)
-            l_Result.Overeni = CBool(g_DataIn(2))
+            l_Result.DIC = g_DataIn(EET_DATA_IN.dic_popl)
+            l_Result.DICZast = g_DataIn(EET_DATA_IN.dic_poverujiciho)
+            l_Result.IDProvoz = g_DataIn(EET_DATA_IN.id_provoz)
+            l_Result.IDPokl = g_DataIn(EET_DATA_IN.id_pokl)
+            l_Result.Overeni = CBool(g_DataIn(EET_DATA_IN.overeni))
             l_Result.TimeOut = IIf(p_Retry = EET_Retry.PrvniZaslani, My.Settings.RequestTimeout, 10) * 1000
             If My.Settings.PlayGround = False Then
                 l_Result.SetURL = My.Settings.EET_EET_Service_EETService.Replace("//pg.", "//prod.")
             End If
 
             If p_Retry = EET_Retry.PrvniZaslani Then
-                g_DataIn(24) = Guid.NewGuid.ToString
+                g_DataIn(EET_DATA_IN.uid) = Guid.NewGuid.ToString
             End If
-            SaveData(g_DataIn(8), g_DataIn, True)
+            SaveData(g_DataIn(EET_DATA_IN.dat_trzby), g_DataIn, True)
             l_date = Now
             Dim l_Date_tp = TimeZoneInfo.ConvertTime(DateTime.Parse(l_date.ToString), TimeZoneInfo.Local)
             l_BKP = l_Date_tp.ToString("yyyy-MM-ddTHH:mm:ssK")
 
             OutDPH(p_Retry)
             If p_Retry = EET_Retry.PrvniZaslani Then
-                SaveOneShop(g_DataIn(8), False)
+                SaveOneShop(g_DataIn(EET_DATA_IN.dat_trzby), False)
             End If
-            Dim l_Date_tb = TimeZoneInfo.ConvertTime(DateTime.Parse(g_DataIn(8)), TimeZoneInfo.Local)
-            l_PKP = l_Result.Trzba(g_DataIn(24), g_DataIn(1) <> "0", g_DataIn(7), l_Date_tb.ToString("yyyy-MM-ddTHH:mm:ssK"), l_BKP, g_DataIn(9).ToDecimal(), g_DataIn(10).ToDecimal(), g_DataIn(11).ToDecimal(),
-                                   g_DataIn(12).ToDecimal(), g_DataIn(13).ToDecimal(), g_DataIn(14).ToDecimal(), g_DataIn(15).ToDecimal(), g_DataIn(16).ToDecimal(),
-                                   g_DataIn(18).ToDecimal(), g_DataIn(19).ToDecimal(), g_DataIn(20).ToDecimal(), g_DataIn(17).ToDecimal(), g_DataIn(21).ToDecimal(), g_DataIn(22).ToDecimal())
+            Dim l_Date_tb = TimeZoneInfo.ConvertTime(DateTime.Parse(g_DataIn(EET_DATA_IN.dat_trzby)), TimeZoneInfo.Local)
+            l_PKP = l_Result.Trzba(g_DataIn(EET_DATA_IN.uid), g_DataIn(EET_DATA_IN.prvnizaslani) <> "0", g_DataIn(EET_DATA_IN.porad_cis), l_Date_tb.ToString("yyyy-MM-ddTHH:mm:ssK"), l_BKP, g_DataIn(EET_DATA_IN.celk_trzba).ToDecimal(), g_DataIn(EET_DATA_IN.zakl_nepodl_dph).ToDecimal(), g_DataIn(EET_DATA_IN.zakl_dan1).ToDecimal(),
+                                   g_DataIn(EET_DATA_IN.dan1).ToDecimal(), g_DataIn(EET_DATA_IN.zakl_dan2).ToDecimal(), g_DataIn(EET_DATA_IN.dan2).ToDecimal(), g_DataIn(EET_DATA_IN.zakl_dan3).ToDecimal(), g_DataIn(EET_DATA_IN.dan3).ToDecimal(),
+                                   g_DataIn(EET_DATA_IN.pouzit_zboz1).ToDecimal(), g_DataIn(EET_DATA_IN.pouzit_zboz2).ToDecimal(), g_DataIn(EET_DATA_IN.pouzit_zboz3).ToDecimal(), g_DataIn(EET_DATA_IN.cest_sluz).ToDecimal(), g_DataIn(EET_DATA_IN.urceno_cerp_zuct).ToDecimal(), g_DataIn(EET_DATA_IN.cerp_zuct).ToDecimal())
             If l_Parse.Length = 1 Then System.IO.File.Delete(g_DataDir + "eetjadu")
 
-            txtUctenka.Text += vbCrLf + "Datum a čas tržby :" + g_DataIn(8) + vbCrLf
-            txtUctenka.Text += "Režim evidence    :" + IIf(g_DataIn(23) = "0", "Běžný", "Zjednodušený") + vbCrLf
+            txtUctenka.Text += vbCrLf + "Datum a čas tržby :" + g_DataIn(EET_DATA_IN.dat_trzby) + vbCrLf
+            txtUctenka.Text += "Režim evidence    :" + IIf(g_DataIn(EET_DATA_IN.rezim) = "0", "Běžný", "Zjednodušený") + vbCrLf
             txtUctenka.Text += "Bezpečnotní kód   :" + l_Result.BKP.Substring(0, 18) + vbCrLf + l_Result.BKP.Substring(18) + vbCrLf
 
             If l_Result.Vysl = 0 Then
@@ -217,7 +216,7 @@ Partial Public Class frmEET
                 EETResultFalse(p_Retry, IIf(l_Result.Vysl = -1, -1000, IIf(l_Result.Vysl = -2, -1001, l_Result.Vysl)), l_Result.BKP, l_Result.PKP, l_Result.EETin, l_Date_txt, l_Result.UUID, l_ChybaText)
             End If
         Else
-            g_Certifikat = CertGet(g_DataIn(0))
+            g_Certifikat = CertGet(g_DataIn(EET_DATA_IN.id_cert))
             l_EET_SL = New clsEET(IIf(p_Retry = EET_Retry.PrvniZaslani, My.Settings.RequestTimeout, 10))
             l_EET_SL.UrlAddress = My.Settings.EET_EET_Service_EETService
             If My.Settings.PlayGround = False Then
@@ -225,109 +224,109 @@ Partial Public Class frmEET
             End If
             l_EET_SL.Certifikat = g_Certifikat
             If p_Retry = EET_Retry.PrvniZaslani Then
-                g_DataIn(24) = Guid.NewGuid.ToString
+                g_DataIn(EET_DATA_IN.uid) = Guid.NewGuid.ToString
             End If
             With l_EET_SL.Hlavicka
-                .uuid_zpravy = g_DataIn(24)
+                .uuid_zpravy = g_DataIn(EET_DATA_IN.uid)
                 .dat_odesl = TimeZoneInfo.ConvertTime(DateTime.Parse(l_EET_SL.DateAsText(Now)), TimeZoneInfo.Local)
-                .prvni_zaslani = g_DataIn(1) <> "0"
-                If g_DataIn(2) = "1" Then
-                    .overeni = CBool("1")
+                .prvni_zaslani = g_DataIn(EET_DATA_IN.prvnizaslani) <> "0"
+                If g_DataIn(EET_DATA_IN.overeni) = "1" Then
+                    .overeni = True
                     .overeniSpecified = True
                 End If
             End With
 
             With l_EET_SL.Data
-                .dic_popl = g_DataIn(3)
-                If g_DataIn(4) <> "" Then
-                    .dic_poverujiciho = g_DataIn(4)
+                .dic_popl = g_DataIn(EET_DATA_IN.dic_popl)
+                If g_DataIn(EET_DATA_IN.dic_poverujiciho) <> "" Then
+                    .dic_poverujiciho = g_DataIn(EET_DATA_IN.dic_poverujiciho)
                 End If
-                .id_provoz = g_DataIn(5)
-                .id_pokl = g_DataIn(6)
-                .porad_cis = g_DataIn(7)
-                .dat_trzby = TimeZoneInfo.ConvertTime(DateTime.Parse(g_DataIn(8)), TimeZoneInfo.Local)
-                .celk_trzba = g_DataIn(9).ToDecimal
-                If g_DataIn(10) <> "" Then
-                    .zakl_nepodl_dph = g_DataIn(10).ToDecimal
+                .id_provoz = g_DataIn(EET_DATA_IN.id_provoz)
+                .id_pokl = g_DataIn(EET_DATA_IN.id_pokl)
+                .porad_cis = g_DataIn(EET_DATA_IN.porad_cis)
+                .dat_trzby = TimeZoneInfo.ConvertTime(DateTime.Parse(g_DataIn(EET_DATA_IN.dat_trzby)), TimeZoneInfo.Local)
+                .celk_trzba = g_DataIn(EET_DATA_IN.celk_trzba).ToDecimal
+                If g_DataIn(EET_DATA_IN.zakl_nepodl_dph) <> "" Then
+                    .zakl_nepodl_dph = g_DataIn(EET_DATA_IN.zakl_nepodl_dph).ToDecimal
                     .zakl_nepodl_dphSpecified = True
                 End If
-                If g_DataIn(11) <> "" Then
-                    .zakl_dan1 = g_DataIn(11).ToDecimal
+                If g_DataIn(EET_DATA_IN.zakl_dan1) <> "" Then
+                    .zakl_dan1 = g_DataIn(EET_DATA_IN.zakl_dan1).ToDecimal
                     .zakl_dan1Specified = True
                 End If
 
-                If g_DataIn(12) <> "" Then
-                    .dan1 = g_DataIn(12).ToDecimal
+                If g_DataIn(EET_DATA_IN.dan1) <> "" Then
+                    .dan1 = g_DataIn(EET_DATA_IN.dan1).ToDecimal
                     .dan1Specified = True
                 End If
 
-                If g_DataIn(13) <> "" Then
-                    .zakl_dan2 = g_DataIn(13).ToDecimal
+                If g_DataIn(EET_DATA_IN.zakl_dan2) <> "" Then
+                    .zakl_dan2 = g_DataIn(EET_DATA_IN.zakl_dan2).ToDecimal
                     .zakl_dan2Specified = True
                 End If
-                If g_DataIn(14) <> "" Then
-                    .dan2 = g_DataIn(14).ToDecimal
+                If g_DataIn(EET_DATA_IN.dan2) <> "" Then
+                    .dan2 = g_DataIn(EET_DATA_IN.dan2).ToDecimal
                     .dan2Specified = True
                 End If
 
-                If g_DataIn(15) <> "" Then
-                    .zakl_dan3 = g_DataIn(15).ToDecimal
+                If g_DataIn(EET_DATA_IN.zakl_dan3) <> "" Then
+                    .zakl_dan3 = g_DataIn(EET_DATA_IN.zakl_dan3).ToDecimal
                     .zakl_dan3Specified = True
                 End If
-                If g_DataIn(16) <> "" Then
-                    .dan3 = g_DataIn(16).ToDecimal
+                If g_DataIn(EET_DATA_IN.dan3) <> "" Then
+                    .dan3 = g_DataIn(EET_DATA_IN.dan3).ToDecimal
                     .dan3Specified = True
                 End If
-                If g_DataIn(17) <> "" Then
-                    .cest_sluz = g_DataIn(17).ToDecimal
+                If g_DataIn(EET_DATA_IN.cest_sluz) <> "" Then
+                    .cest_sluz = g_DataIn(EET_DATA_IN.cest_sluz).ToDecimal
                     .cest_sluzSpecified = True
                 End If
 
-                If g_DataIn(18) <> "" Then
-                    .pouzit_zboz1 = g_DataIn(18).ToDecimal
+                If g_DataIn(EET_DATA_IN.pouzit_zboz1) <> "" Then
+                    .pouzit_zboz1 = g_DataIn(EET_DATA_IN.pouzit_zboz1).ToDecimal
                     .pouzit_zboz1Specified = True
                 End If
 
-                If g_DataIn(19) <> "" Then
-                    .pouzit_zboz2 = g_DataIn(19).ToDecimal
+                If g_DataIn(EET_DATA_IN.pouzit_zboz2) <> "" Then
+                    .pouzit_zboz2 = g_DataIn(EET_DATA_IN.pouzit_zboz2).ToDecimal
                     .pouzit_zboz2Specified = True
                 End If
 
-                If g_DataIn(20) <> "" Then
-                    .pouzit_zboz3 = g_DataIn(20).ToDecimal
+                If g_DataIn(EET_DATA_IN.pouzit_zboz3) <> "" Then
+                    .pouzit_zboz3 = g_DataIn(EET_DATA_IN.pouzit_zboz3).ToDecimal
                     .pouzit_zboz3Specified = True
                 End If
 
-                If g_DataIn(21) <> "" Then
-                    .urceno_cerp_zuct = g_DataIn(21).ToDecimal
+                If g_DataIn(EET_DATA_IN.urceno_cerp_zuct) <> "" Then
+                    .urceno_cerp_zuct = g_DataIn(EET_DATA_IN.urceno_cerp_zuct).ToDecimal
                     .urceno_cerp_zuctSpecified = True
                 End If
 
-                If g_DataIn(22) <> "" Then
-                    .cerp_zuct = g_DataIn(22).ToDecimal
+                If g_DataIn(EET_DATA_IN.cerp_zuct) <> "" Then
+                    .cerp_zuct = g_DataIn(EET_DATA_IN.cerp_zuct).ToDecimal
                     .cerp_zuctSpecified = True
                 End If
 
-                .rezim = CInt(g_DataIn(23))
+                .rezim = CInt(g_DataIn(EET_DATA_IN.rezim))
             End With
 
             l_EET_SL.VypoctiPKPaBKP()
             txtBKP.Text = l_EET_SL.BKP
             OutDPH(p_Retry)
-            l_odesl_date = DateTime.Parse(g_DataIn(8))
-            If g_DataIn(2) = "0" Then
-                SaveData(g_DataIn(8), g_DataIn, True)
+            l_odesl_date = DateTime.Parse(g_DataIn(EET_DATA_IN.dat_trzby))
+            If g_DataIn(EET_DATA_IN.overeni) = "0" Then
+                SaveData(g_DataIn(EET_DATA_IN.dat_trzby), g_DataIn, True)
             End If
             Application.DoEvents()
             l_Success = False
             l_Success = l_EET_SL.OdeslaniTrzby
 
             If p_Retry = EET_Retry.PrvniZaslani Then
-                SaveOneShop(g_DataIn(8), False)
+                SaveOneShop(g_DataIn(EET_DATA_IN.dat_trzby), False)
             End If
 
-            txtUctenka.Text += vbCrLf + "Datum a čas tržby :" + g_DataIn(8) + vbCrLf
-            txtUctenka.Text += "Režim evidence    :" + IIf(g_DataIn(23) = "0", "Běžný", "Zjednodušený") + vbCrLf
+            txtUctenka.Text += vbCrLf + "Datum a čas tržby :" + g_DataIn(EET_DATA_IN.dat_trzby) + vbCrLf
+            txtUctenka.Text += "Režim evidence    :" + IIf(g_DataIn(EET_DATA_IN.rezim) = "0", "Běžný", "Zjednodušený") + vbCrLf
             txtUctenka.Text += "Bezpečnotní kód   :" + l_EET_SL.BKP.Substring(0, 18) + vbCrLf + l_EET_SL.BKP.Substring(18) + vbCrLf
 
             If l_Success Then

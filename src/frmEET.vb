@@ -44,12 +44,12 @@ Partial Public Class frmEET
     ''' </summary>
     Private g_Certifikat As X509Certificate2
     ''' <summary>
-    ''' VB array bounds are upper bounds, so Max()+1-1 gives an array of Max+1 strings. If the enum
+    ''' VB array bounds are upper bounds, so Max() gives an array of Max+1 strings. If the enum
     ''' values run from 0 up, for example 0 to 12, there is one slot per value, indexes 0 to 12.
     ''' g_DataOut below is sized the same way from EET_DATA_OUT.
     ''' </summary>
-    Private g_DataIn As String() = New String(System.[Enum].GetValues(GetType(EET_DATA_IN)).Cast(Of EET_DATA_IN)().Max() + 1 - 1) {}
-    Private g_DataOut As String() = New String(System.[Enum].GetValues(GetType(EET_DATA_OUT)).Cast(Of EET_DATA_OUT)().Max() + 1 - 1) {}
+    Private g_DataIn As String() = New String(System.[Enum].GetValues(GetType(EET_DATA_IN)).Cast(Of EET_DATA_IN)().Max()) {}
+    Private g_DataOut As String() = New String(System.[Enum].GetValues(GetType(EET_DATA_OUT)).Cast(Of EET_DATA_OUT)().Max()) {}
 
 
     Private g_DataDir As String

@@ -73,7 +73,7 @@ Friend Module modExtensions
         Dim l_NFI As NumberFormatInfo = CType(NumberFormatInfo.CurrentInfo.Clone, NumberFormatInfo)
         ' The group separator is cleared so 1234.5 comes out as "1234,50" under a comma culture.
         ' Working on a clone leaves the current culture's own format unchanged.
-        l_NFI.NumberGroupSeparator = "" ' Revize Bod 14
+        l_NFI.NumberGroupSeparator = ""
         l_NFI.NumberDecimalDigits = p_Precision
         Dim l_Result As String = p_Input.ToString("N", l_NFI)
         ' Padding only widens the result; a longer result is not cut.
