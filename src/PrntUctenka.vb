@@ -77,9 +77,6 @@ Public Class PrntUctenka
         Dim l_pw As Single = PrinterSettings.DefaultPageSettings.PrintableArea.Width
         If l_pw = 0 Then l_pw = PrinterSettings.DefaultPageSettings.PaperSize.Width
         Dim l_s As Single = l_pw * 72 / 100 / 210
-        Dim l_r As RectangleF
-        l_r = New RectangleF(l_f * l_s, l_t * l_s, l_w * l_s, l_h * l_s)
-
-        Return l_r
+        Return New RectangleF(l_f * l_s, l_t * l_s, l_w * l_s, l_h * l_s)
     End Function
 End Class

@@ -245,8 +245,8 @@ Public Class frmParams
             Dim v_Txt As String = v_SubTab.Attributes("Text").Value
             ' A section with blank Text is shown in the menu under its Name.
             If v_Txt.Trim = "" Then v_Txt = v_SubTab.Attributes("Name").Value
-            Dim ToolStrip As New ToolStripMenuItem(v_Txt, Nothing, AddressOf ZmenaClick, "itm" & v_SubTab.Attributes("Id").Value)
-            Me.itmZmena.DropDownItems.Add(ToolStrip)
+            Dim v_Itm As New ToolStripMenuItem(v_Txt, Nothing, AddressOf ZmenaClick, "itm" & v_SubTab.Attributes("Id").Value)
+            Me.itmZmena.DropDownItems.Add(v_Itm)
             For Each v_ElementKarta As XmlElement In v_SubTab.SelectNodes("Button")
                 ' Values are given in tblKarty column order: Color, Area, Value, Zkratka, Popis,
                 ' item Id, group Id, Status.
@@ -374,10 +374,10 @@ Public Class frmParams
     Private Sub grdKarty_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdKarty.SelectionChanged
         ' Editing, moving and toggling an item need a current row, so they are disabled when the
         ' grid has none.
-        Dim v_Bool As Boolean = grdKarty.CurrentDataRow Is Nothing
-        itmOprav.Enabled = Not v_Bool
-        itmZmena.Enabled = Not v_Bool
-        itmZrus.Enabled = Not v_Bool
+        Dim v_NoRow As Boolean = grdKarty.CurrentDataRow Is Nothing
+        itmOprav.Enabled = Not v_NoRow
+        itmZmena.Enabled = Not v_NoRow
+        itmZrus.Enabled = Not v_NoRow
     End Sub
 
 #End Region

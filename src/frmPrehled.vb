@@ -156,13 +156,13 @@ Public Class frmPrehled
         If e.RowIndex >= 0 AndAlso e.ColumnIndex = grdPodani.Columns("colStatus").Index Then
 
             Dim l_cell As DataGridViewCell = grdPodani.Rows(e.RowIndex).Cells(e.ColumnIndex)
-            Dim l_pocet As Object = grdPodani.Rows(e.RowIndex).Cells("img_Status").Value
+            Dim l_Status As Object = grdPodani.Rows(e.RowIndex).Cells("img_Status").Value
 
-            If Not IsDBNull(l_pocet) Then
+            If Not IsDBNull(l_Status) Then
                 ' The hidden img_Status value picks the image: 0 unknown (tooltip: time limit
                 ' expired), 1 error (not accepted), 2 ok (accepted without error).
-                l_cell.Value = g_ImageStatus.Item(CInt(l_pocet))
-                l_cell.ToolTipText = CStr(IIf(l_pocet = 0, "Vypršel časový limit", IIf(l_pocet = 1, "Nepřijato", "Přijato bez chyby")))
+                l_cell.Value = g_ImageStatus.Item(CInt(l_Status))
+                l_cell.ToolTipText = CStr(IIf(l_Status = 0, "Vypršel časový limit", IIf(l_Status = 1, "Nepřijato", "Přijato bez chyby")))
             End If
 
         End If

@@ -32,15 +32,15 @@ Public Class frmPrehledKarty
         g_DataDir = p_DataDir
 
         'Nacist adresare jednotlivych obdobi
-        Dim l_g_EetDirs(-1) As String
+        Dim l_EetDirs(-1) As String
         If My.Settings.PlayGround = True Then
-            l_g_EetDirs = Directory.GetDirectories(g_DataDir, "PG-EET*")
+            l_EetDirs = Directory.GetDirectories(g_DataDir, "PG-EET*")
         Else
-            l_g_EetDirs = Directory.GetDirectories(g_DataDir, "EET*")
+            l_EetDirs = Directory.GetDirectories(g_DataDir, "EET*")
         End If
 
         'Pokud neni platny adresar
-        If l_g_EetDirs.Length = 0 Then
+        If l_EetDirs.Length = 0 Then
             MessageBox.Show("Nejsou žádné prodeje karet", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
             Exit Sub
@@ -50,22 +50,22 @@ Public Class frmPrehledKarty
         Dim l_Idx As Integer = -1
 
         Dim i As Integer
-        Dim l_File() As String
+        Dim l_SubDir() As String
         Dim j As Integer
         Dim l_Files() As String
-        For i = 0 To l_g_EetDirs.Length - 1
+        For i = 0 To l_EetDirs.Length - 1
             ' Only subdirectories holding at least one *Shop.TXT file become selectable periods.
-            l_File = Directory.GetDirectories(l_g_EetDirs(i))
+            l_SubDir = Directory.GetDirectories(l_EetDirs(i))
 
-            For j = 0 To l_File.Length - 1
-                l_Files = Directory.GetFiles(l_File(j) & "\", "*Shop.TXT")
+            For j = 0 To l_SubDir.Length - 1
+                l_Files = Directory.GetFiles(l_SubDir(j) & "\", "*Shop.TXT")
                 If l_Files.Length > 0 Then
                     l_Idx = l_Idx + 1
                     ReDim Preserve g_FilesDir(l_Idx), g_ItemDir(l_Idx)
-                    g_FilesDir(l_Idx) = l_File(j)
+                    g_FilesDir(l_Idx) = l_SubDir(j)
                     ' Example: period directory "EETabc" with subdirectory "7" gives the item "abc
                     ' - 07".
-                    g_ItemDir(l_Idx) = Path.GetFileName(l_g_EetDirs(i)).Substring(IIf(My.Settings.PlayGround, 6, 3)) & " - " & Path.GetFileName(l_File(j)).PadLeft(2, "0")
+                    g_ItemDir(l_Idx) = Path.GetFileName(l_EetDirs(i)).Substring(IIf(My.Settings.PlayGround, 6, 3)) & " - " & Path.GetFileName(l_SubDir(j)).PadLeft(2, "0")
                 End If
             Next j
         Next i
@@ -86,7 +86,7 @@ Public Class frmPrehledKarty
 
     End Sub
 
-    Private Sub frmPrehled_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmPrehledKarty_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Selecting the last period runs cmbObdobi_SelectedIndexChanged, which fills cmbDen; the
         ' last cmbDen entry is then "Celkem" when there are several days.
         If cmbObdobi.Items.Count > 0 AndAlso cmbObdobi.SelectedIndex < 0 Then
