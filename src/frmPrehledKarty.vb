@@ -135,10 +135,9 @@ Public Class frmPrehledKarty
             l_DayShop.Fill(g_DayFiles(cmbDen.SelectedIndex))
         End If
 
-        ' Example: rows of one code with 2 at 10 and 1 at 12 give Mnozstvi 3 and Trzba 32, under
-        ' the code's latest name.
+        ' Example: rows of one code with 2 at 10 and 1 at 12 give Mnozstvi 3 and Trzba 32.
         Dim l_PohybyDenni = From l_Row As dtsEET.tblPohybyRow In DtsPrehled.tblPohyby _
-                            Group By Kod = l_Row.Kod, OblastDPH = l_Row.OblastDPH Into Group _
+                            Group By Kod = l_Row.Kod, OblastDPH = l_Row.OblastDPH, Nazev = l_Row.Nazev Into Group _
                             Select Kod, OblastDPH, Nazev = Group.Last.Nazev, Mnozstvi = Group.Sum(Function(p) p.Mnozstvi), Trzba = Group.Sum(Function(p) p.Mnozstvi * p.Cena)
 
         ' Clearing first keeps rows from an earlier selection out of the grid.

@@ -97,7 +97,8 @@ Public Class OverviewTests
         ' tax area|text per item; an empty or zero price is an amount button.
         ShopDay(l_Dir, #3/5/2020#, "100|0|2020-03-05-14~2|K1|15.50|S_Dani1|Rohlík~1|K2|30|S_Dani2|Mléko", "0|45|2020-03-05-15~45|EET002|0|S_Dani1|Základní sazba")
         ShopDay(l_Dir, #3/12/2020#, "50|0|2020-03-12-1~3|K1|15.50|S_Dani1|Rohlík~20|EET002||S_Dani1|Základní sazba")
-        ShopDay(l_Dir, #4/1/2020#, "10|0|2020-04-01-1~1|K2|10|S_Dani2|Mléko")
+        ' A cash deposit and a withdrawal share the code VkladVyber and differ by their text.
+        ShopDay(l_Dir, #4/1/2020#, "10|0|2020-04-01-1~1|K2|10|S_Dani2|Mléko", "0|0|1.4.2020 9:00:00~500|VkladVyber|||Vklad hotovosti", "0|0|1.4.2020 9:05:00~200|VkladVyber|||Výběr hotovosti")
         Dim l_Seen As New List(Of String())
         Open(l_Dir, Function(t) t.itmKarty, Function(f)
                                                 Dim l_View As frmPrehledKarty = f
@@ -114,7 +115,7 @@ Public Class OverviewTests
                                                 Return True
                                             End Function)
         Assert.Equal({" 1"}, l_Seen(0))
-        Assert.Equal({"K2 S_Dani2 Mléko 1 10", "cash 10 card 0"}, l_Seen(1))
+        Assert.Equal({"K2 S_Dani2 Mléko 1 10", "VkladVyber  Vklad hotovosti 1 500", "VkladVyber  Výběr hotovosti 1 200", "cash 10 card 0"}, l_Seen(1))
         Assert.Equal({" 5", "12", "Celkem"}, l_Seen(2))
         Assert.Equal({"K1 S_Dani1 Rohlík 5 77.5", "K2 S_Dani2 Mléko 1 30", "EET002 S_Dani1 Základní sazba 2 65", "cash 150 card 45"}, l_Seen(3))
         Assert.Equal({"K1 S_Dani1 Rohlík 2 31", "K2 S_Dani2 Mléko 1 30", "EET002 S_Dani1 Základní sazba 1 45", "cash 100 card 45"}, l_Seen(4))
